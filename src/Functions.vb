@@ -8,11 +8,6 @@ Public Class Functions
         ' funzione piccola utilissima perchè essendo il conteggio della tua tabella affiancata a quello in script
         ' scrivere ogni volta l'intera funzione è inutile, così basta scrivere solo Functions.TuoPunto
         ' e tutto viene fatto in automatico.
-        Dim CastPoints As Integer
-        ' The label text is converted to Integer implicitly, so text that is not a number throws
-        ' here.
-        CastPoints = Singleplayer.LED1.Text
-        CastPoints += 1
         My.MySettings.Default.PointsPLA += 1
     End Sub
 
@@ -21,9 +16,6 @@ Public Class Functions
     ''' </summary>
     Public Shared Sub SuoPunto()
         ' come sopra
-        Dim CastPoints As Integer
-        CastPoints = Singleplayer.LED2.Text
-        CastPoints += 1
         My.MySettings.Default.PointsCPU += 1
     End Sub
 
