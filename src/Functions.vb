@@ -318,7 +318,7 @@ Public Class Functions
     Public Shared Sub Reset()
         ' Riporta lo stato di gioco al valore di Default
         partitaTerminata = False
-        mt = True
+        turnoGiocatore = True
         vincita = 0
         caselle(0) = 0 ' nessun segno
         caselle(1) = 0 'nessun segno

@@ -33,7 +33,7 @@ Public Class Singleplayer
         My.Computer.Audio.Play(My.Resources.Click2, AudioPlayMode.Background)
         Controlla()
         ' The player gets the turn back only after Controlla has judged the computer's move.
-        mt = True
+        turnoGiocatore = True
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Reset()
     End Sub
 
@@ -45,13 +45,13 @@ Public Class Singleplayer
         ' The nine box handlers differ only in the index. C0 to C2 are the top row, C3 to C5 the
         ' middle row and C6 to C8 the bottom row, matching caselle(0) to caselle(8). A change to
         ' one handler must be made in all nine.
-        If mt = True Then
+        If turnoGiocatore = True Then
             ' 0 marks an empty box; the player's mark is 1.
             If caselle(0) = 0 Then
                 caselle(0) = 1
                 ' The turn passes away from the player before DoEvents below, so any click handled
                 ' during it gets "Please wait your turn" instead of a second move.
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 ' Background mode returns at once, so the sound does not delay the move.
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
@@ -74,10 +74,10 @@ Public Class Singleplayer
     Private Sub C1_Click(sender As Object, e As EventArgs) Handles C1.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(1) = 0 Then
                 caselle(1) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -95,10 +95,10 @@ Public Class Singleplayer
     Private Sub C2_Click(sender As Object, e As EventArgs) Handles C2.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(2) = 0 Then
                 caselle(2) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -116,10 +116,10 @@ Public Class Singleplayer
     Private Sub C3_Click(sender As Object, e As EventArgs) Handles C3.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(3) = 0 Then
                 caselle(3) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -137,10 +137,10 @@ Public Class Singleplayer
     Private Sub C4_Click(sender As Object, e As EventArgs) Handles C4.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(4) = 0 Then
                 caselle(4) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -158,10 +158,10 @@ Public Class Singleplayer
     Private Sub C5_Click(sender As Object, e As EventArgs) Handles C5.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(5) = 0 Then
                 caselle(5) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -179,10 +179,10 @@ Public Class Singleplayer
     Private Sub C6_Click(sender As Object, e As EventArgs) Handles C6.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(6) = 0 Then
                 caselle(6) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -200,10 +200,10 @@ Public Class Singleplayer
     Private Sub C7_Click(sender As Object, e As EventArgs) Handles C7.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(7) = 0 Then
                 caselle(7) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()
@@ -221,10 +221,10 @@ Public Class Singleplayer
     Private Sub C8_Click(sender As Object, e As EventArgs) Handles C8.Click
         If partitaTerminata = True Then Avviso("Match finished. Started another board.") : Exit Sub
 
-        If mt = True Then
+        If turnoGiocatore = True Then
             If caselle(8) = 0 Then
                 caselle(8) = 1
-                mt = False
+                turnoGiocatore = False
                 AggiornaCampo()
                 My.Computer.Audio.Play(My.Resources.Click, AudioPlayMode.Background)
                 Controlla()

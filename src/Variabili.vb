@@ -12,6 +12,6 @@ Module Variabili
     ' La partita è finita?
     Public partitaTerminata As Boolean = False
     ' Turno del giocatore: si comincia sempre dal giocatore
-    Public mt As Boolean = True
+    Public turnoGiocatore As Boolean = True
 
 End Module

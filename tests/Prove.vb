@@ -81,7 +81,7 @@ Public Class Lavori
         Assert.Equal(1, caselle.Count(Function(casella) casella = 2))
         Dim o = Array.IndexOf(caselle, 2)
         Assert.Equal(Centro(OX2000.My.Resources.SO), Centro(CType(Gioco.Controls("C" & o), PictureBox).Image))
-        Assert.True(mt)
+        Assert.True(turnoGiocatore)
     End Sub
 
     <Fact>
@@ -105,7 +105,7 @@ Public Class Lavori
         Clicca(Gioco.C4)
         Assert.Equal("This box is already used. Please choose another.", Gioco.LbAvviso.Text)
         Assert.Equal(0, caselle.Count(Function(casella) casella = 2))
-        mt = False
+        turnoGiocatore = False
         Clicca(Gioco.C0)
         Assert.Equal("Please wait your turn.", Gioco.LbAvviso.Text)
         Assert.Equal(0, caselle(0))
