@@ -22,9 +22,9 @@ Public Class Functions
     Public Shared Sub ComputerSceglieCasella()
         ' rand.Next(0, 9) returns 0 to 8 inclusive, one index per square. This needs at least one
         ' square equal to 0, because a taken square makes it draw again by calling itself.
-        c = rand.Next(0, 9)
-        If caselle(c) = 0 Then
-            caselle(c) = 2
+        casellaComputer = rand.Next(0, 9)
+        If caselle(casellaComputer) = 0 Then
+            caselle(casellaComputer) = 2
         Else
             ComputerSceglieCasella()
         End If

@@ -237,7 +237,7 @@ Public Class Regole
         Dim campo = {1, 2, 1, 1, 2, 2, 2, 1, 0}
         campo.CopyTo(caselle, 0)
         Functions.ComputerSceglieCasella()
-        Assert.Equal(8, c)
+        Assert.Equal(8, casellaComputer)
         Assert.Equal(2, caselle(8))
     End Sub
 
